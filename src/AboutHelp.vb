@@ -9,15 +9,15 @@ Public Class AboutHelp
 
     Public Sub New()
         lblHelp.Location = New Point(12, 12)
-        lblHelp.Size = New Size(336, 150)
+        lblHelp.Size = New Size(336, 190)
         lblHelp.Text = "ReliTimer shows the time, and has a countdown timer and a stopwatch." & vbCrLf & vbCrLf & _
             "Timer: enter the minutes to run and press Start. The bar fills once a second; when it is full the alarm sound plays until you press OK. Pause keeps the count, Reset clears it." & vbCrLf & vbCrLf & _
             "Stopwatch: Start counts seconds, minutes and hours. Pause keeps the count, Reset clears it." & vbCrLf & vbCrLf & _
             "Settings: Change picks a .wav file for the alarm, Play tries it, Apply saves it and Cancel keeps the saved one."
-        btnOK.Location = New Point(273, 168)
+        btnOK.Location = New Point(273, 208)
         btnOK.Text = "OK"
         Me.Controls.AddRange(New Control() {lblHelp, btnOK})
-        Me.ClientSize = New Size(360, 200)
+        Me.ClientSize = New Size(360, 240)
         Me.FormBorderStyle = Windows.Forms.FormBorderStyle.FixedDialog
         Me.StartPosition = FormStartPosition.CenterScreen
         Me.Text = "About ReliTimer"

@@ -5,8 +5,8 @@ Imports System.Reflection
 
 ''' <summary>
 ''' Drives the program's own forms as a user would: raises the controls' own events and answers the
-''' modal boxes that a step opens. Each test ends with every window disposed and no skin file, so
-''' the next one starts the program afresh.
+''' modal boxes that a step opens. Each test ends with every default instance disposed and no skin
+''' file, so the next one starts the program afresh.
 ''' </summary>
 Public MustInherit Class UiTest
     Implements IDisposable
@@ -57,8 +57,8 @@ Public MustInherit Class UiTest
     End Function
 
     Public Overridable Sub Dispose() Implements IDisposable.Dispose
-        For Each openForm In Application.OpenForms.Cast(Of Form)().ToList()
-            openForm.Dispose()
+        For Each defaultInstance In App.Forms.GetType().GetProperties()
+            defaultInstance.SetValue(App.Forms, Nothing)
         Next
         IO.File.Delete(SkinFile)
     End Sub
