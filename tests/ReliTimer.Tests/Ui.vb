@@ -45,6 +45,7 @@ Public MustInherit Class UiTest
                             box.Controls.OfType(Of ComboBox)().First(Function(c) c.Text = "").Text = pick
                             open.PerformClick()
                         ElseIf ready Is Nothing OrElse ready() OrElse Date.Now > giveUp Then
+                            ' Mono's message box keeps its text in msgbox_text.
                             texts.Add(CStr(box.GetType().GetField("msgbox_text", Members).GetValue(box)))
                             box.DialogResult = DialogResult.OK
                         End If
@@ -60,6 +61,8 @@ Public MustInherit Class UiTest
         For Each defaultInstance In App.Forms.GetType().GetProperties()
             defaultInstance.SetValue(App.Forms, Nothing)
         Next
+        ' Takes what the windows left queued, such as Quit's end of the program, before the next test.
+        Application.DoEvents()
         IO.File.Delete(SkinFile)
     End Sub
 
