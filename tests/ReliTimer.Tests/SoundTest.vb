@@ -10,7 +10,7 @@ Public MustInherit Class SoundTest
     Protected ReadOnly Wav As String = IO.Path.Combine(IO.Path.GetTempPath(), "relitimer-test.wav")
     Protected Const WavHeader As Integer = 44
 
-    ''' <summary>Writes one second of a tone as a 16-bit mono WAV at 8000 frames a second.</summary>
+    ''' <summary>Empties the stand-in's file and writes Wav: one second of a tone, 16-bit mono at 8000 Hz.</summary>
     Protected Sub New()
         IO.File.Delete(SoundFile)
         Using writer As New IO.BinaryWriter(IO.File.Create(Wav))
