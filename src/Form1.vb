@@ -54,7 +54,8 @@ Public Class Form1
         If TotalSeconds <= Counter Then 'If the specified time has elapsed
             ' BackgroundLoop repeats the sound until Audio.Stop is called, so the sound keeps
             ' playing for as long as the message box is open.
-            My.Computer.Audio.Play(TextBox1.Text, AudioPlayMode.BackgroundLoop) 'Play the sound that user has specified 
+            ' A sound file that is not there is skipped, so the box still shows.
+            If File.Exists(TextBox1.Text) Then My.Computer.Audio.Play(TextBox1.Text, AudioPlayMode.BackgroundLoop) 'Play the sound that user has specified 
             ' The timer is stopped before the message box opens. The box is modal but still pumps
             ' messages, so a running timer would keep raising Tick and open more boxes.
             Timer1.Stop() 'Stop the timer

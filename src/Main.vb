@@ -62,8 +62,7 @@ Public Class Main
         TextBox1.Text = CType(arrlistDiary(arrlistDiary.Count - 1), String)
         IndexPointer = arrlistDiary.Count - 1
 
-        ' Only "Skin2" gets the short time format, and only until the first tick. After that,
-        ' Timer1_Tick always writes the long format.
+        ' Only "Skin2" gets the short time format; Timer1_Tick keeps to it.
         If TextBox1.Text = "Skin2" Then
             Dim DateAndTime As Date = Now
             Label1.Text = DateAndTime.ToShortTimeString()
@@ -181,7 +180,11 @@ Public Class Main
 
         Counter += 1
         dteDate = Now
-        Label1.Text = dteDate.ToLongTimeString
+        If TextBox1.Text = "Skin2" Then
+            Label1.Text = dteDate.ToShortTimeString
+        Else
+            Label1.Text = dteDate.ToLongTimeString
+        End If
 
     End Sub
 

@@ -20,7 +20,11 @@ Public Class Sound
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPlay.Click
         ' Background mode returns at once; a new Play or Stop replaces a sound still playing.
-        My.Computer.Audio.Play(rtbAddress.Text, AudioPlayMode.Background)
+        If File.Exists(rtbAddress.Text) Then
+            My.Computer.Audio.Play(rtbAddress.Text, AudioPlayMode.Background)
+        Else
+            MsgBox("The sound file could not be found!")
+        End If
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -110,7 +114,8 @@ Public Class Sound
     End Sub
 
     Private Sub imgClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgClose.Click
-        ' Closing reverts to the saved sound, like Cancel.
+        ' Closing stops the preview and reverts to the saved sound, like Cancel.
+        My.Computer.Audio.Stop()
         Form1_Load(Me, e)
         Me.Hide()
     End Sub

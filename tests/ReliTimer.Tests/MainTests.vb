@@ -10,8 +10,7 @@ Public Class MainTests
         Assert.Equal("Skin2", main.TextBox1.Text)
         Assert.Equal(Date.Now.ToShortTimeString(), main.Label1.Text)
         Tick(main.Timer1)
-        Assert.InRange(Date.Parse(main.Label1.Text), Date.Now.AddSeconds(-2), Date.Now)
-        Assert.Equal(Date.Parse(main.Label1.Text).ToLongTimeString(), main.Label1.Text)
+        Assert.Equal(Date.Now.ToShortTimeString(), main.Label1.Text)
     End Sub
 
     <Fact>
@@ -21,6 +20,9 @@ Public Class MainTests
             Dim main = App.Forms.Main
             main.Show()
             Assert.Equal("", main.TextBox1.Text)
+            Assert.Equal(Date.Parse(main.Label1.Text).ToLongTimeString(), main.Label1.Text)
+            Tick(main.Timer1)
+            Assert.InRange(Date.Parse(main.Label1.Text), Date.Now.AddSeconds(-2), Date.Now)
             Assert.Equal(Date.Parse(main.Label1.Text).ToLongTimeString(), main.Label1.Text)
             main.Dispose()
         Next

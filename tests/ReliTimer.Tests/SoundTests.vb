@@ -31,6 +31,13 @@ Public Class SoundTests
     End Sub
 
     <Fact>
+    Public Sub Play_with_a_missing_sound_says_it_could_not_be_found()
+        Dim sound = OpenSettings()
+        sound.rtbAddress.Text = Wav & ".missing"
+        Assert.Equal({"The sound file could not be found!"}, Answering(Sub() Click(sound.btnPlay)))
+    End Sub
+
+    <Fact>
     Public Sub Cancel_and_close_drop_an_unsaved_pick()
         Dim sound = OpenSettings()
         For Each drop As Control In {sound.btnCancel, sound.imgClose}
