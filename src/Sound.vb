@@ -18,7 +18,7 @@ Public Class Sound
         End If
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPlay.Click
+    Private Sub btnPlay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPlay.Click
         ' Background mode returns at once; a new Play or Stop replaces a sound still playing.
         If File.Exists(rtbAddress.Text) Then
             My.Computer.Audio.Play(rtbAddress.Text, AudioPlayMode.Background)
@@ -27,7 +27,7 @@ Public Class Sound
         End If
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Sound_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         rtbAddress.Text = My.Settings.Sound
     End Sub
 
@@ -68,12 +68,12 @@ Public Class Sound
         SW.Close()
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         ' Stop the preview first so it does not keep playing after the window is hidden.
         My.Computer.Audio.Stop()
         ' Unsaved picks are dropped by reloading the saved sound; the Load event fires only once
         ' per form instance, and this form is hidden rather than closed, so it is called directly.
-        Form1_Load(Me, e)
+        Sound_Load(Me, e)
         Me.Hide()
     End Sub
 
@@ -85,7 +85,7 @@ Public Class Sound
         btnChange.ForeColor = Color.White
     End Sub
 
-    Private Sub Button1_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPlay.MouseEnter
+    Private Sub btnPlay_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPlay.MouseEnter
         btnPlay.BackgroundImage = My.Resources.Resources.PlayHover
     End Sub
 
@@ -101,7 +101,7 @@ Public Class Sound
         btnApply.ForeColor = Color.White
     End Sub
 
-    Private Sub Button2_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.MouseEnter
+    Private Sub btnCancel_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.MouseEnter
         btnCancel.ForeColor = Color.FromArgb(224, 24, 24)
     End Sub
 
@@ -116,7 +116,7 @@ Public Class Sound
     Private Sub imgClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgClose.Click
         ' Closing stops the preview and reverts to the saved sound, like Cancel.
         My.Computer.Audio.Stop()
-        Form1_Load(Me, e)
+        Sound_Load(Me, e)
         Me.Hide()
     End Sub
 
