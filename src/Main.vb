@@ -9,21 +9,21 @@ Public Class Main
 
     Private Sub btnHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
-        Form1_Load(Me, e)
+        LoadSkin(Me, e)
         Help.Show()
 
     End Sub
 
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
-        Form1_Load(Me, e)
+        LoadSkin(Me, e)
         Quit.Show()
 
     End Sub
 
     Private Sub btnTimer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTimer.Click
 
-        Form1_Load(Me, e)
+        LoadSkin(Me, e)
         ' The main form is hidden rather than closed, so this instance and its timer stay alive.
         Me.Hide()
         Form1.Show()
@@ -32,7 +32,7 @@ Public Class Main
 
     Private Sub btnStopWatch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStopWatch.Click
 
-        Form1_Load(Me, e)
+        LoadSkin(Me, e)
         Me.Hide()
         Stopwatch.Show()
 
@@ -40,7 +40,7 @@ Public Class Main
 
     Private Sub SoundToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
-        Form1_Load(Me, e)
+        LoadSkin(Me, e)
         Sound.Show()
 
     End Sub
@@ -86,7 +86,7 @@ Public Class Main
 
     Private Sub SkinsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
-        Form1_Load(Me, e)
+        LoadSkin(Me, e)
         Skin.Show()
 
     End Sub
@@ -96,7 +96,7 @@ Public Class Main
     ''' handlers call it again so that TextBox1 holds the current saved skin before another window
     ''' opens.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub LoadSkin(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim strDiary As String
         strDiary = "C:\Program Files\ReliTimer\Skins\skin.txt"
@@ -153,7 +153,7 @@ Public Class Main
 
     Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
-        Form1_Load(Me, e)
+        LoadSkin(Me, e)
         About.Show()
 
     End Sub
@@ -214,14 +214,14 @@ Public Class Main
 
     Private Sub pbxSettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbxSettings.Click
 
-        Form1_Load(Me, e)
+        LoadSkin(Me, e)
         Sound.Show()
 
     End Sub
 
     Private Sub pbxHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbxHelp.Click
 
-        Form1_Load(Me, e)
+        LoadSkin(Me, e)
         AboutHelp.Show()
 
 

@@ -14,7 +14,7 @@ Public Class Stopwatch
     ''' </summary>
     Dim IndexPointer
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub LoadSkin(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' input the file path of where the text file will go
         Dim path As String = "C:\Program Files\ReliTimer\Skins\skin.txt"
@@ -49,7 +49,7 @@ Public Class Stopwatch
         Dim arrDummy As New ArrayList
 
         ' The test comes after the first read, so even an empty file adds one entry and the list
-        ' is never empty; Count - 1 in Form1_Load is therefore never -1.
+        ' is never empty; Count - 1 in LoadSkin is therefore never -1.
         Do
 
             ' loop until the end of the file
@@ -73,7 +73,7 @@ Public Class Stopwatch
     Private Sub btnStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' This reads the skin file again. When the file is absent, each call appends one more
         ' empty entry to arrlistDiary.
-        Call Form1_Load(Me, e)
+        Call LoadSkin(Me, e)
         Timer1.Interval = 1000
         Timer1.Start()
     End Sub
@@ -118,18 +118,18 @@ Public Class Stopwatch
     End Sub
 
     Private Sub btnPause_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Call Form1_Load(Me, e)
+        Call LoadSkin(Me, e)
         Timer1.Stop()
     End Sub
 
     Private Sub btnExitStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Call Form1_Load(Me, e)
+        Call LoadSkin(Me, e)
         Me.Hide()
         Main.Show()
     End Sub
 
     Private Sub btnQuit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Call Form1_Load(Me, e)
+        Call LoadSkin(Me, e)
         Quit.Show()
     End Sub
 
@@ -138,7 +138,7 @@ Public Class Stopwatch
     End Sub
 
     Private Sub btnReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Call Form1_Load(Me, e)
+        Call LoadSkin(Me, e)
         Counter = 0
         Label1.Text = 0
         Timer1.Stop()
@@ -258,7 +258,7 @@ Public Class Stopwatch
 
 
     Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
-        Call Form1_Load(Me, e)
+        Call LoadSkin(Me, e)
         ' Hiding does not stop Timer1, so counting goes on while the main window is shown.
         Me.Hide()
         Main.Show()
