@@ -3,7 +3,7 @@ Imports System.IO    'Import the System.IO namespace
 Public Class Form1
     Private Counter 'Declaration of the variable Counter
     Private TotalSeconds 'Delcaration of the variable TotalSeconds
-    Dim arrlistDiary As New ArrayList() 'Declare a new Array List
+    Dim arrlistSkin As New ArrayList() 'Declare a new Array List
     Dim IndexPointer
 
     ''' <summary>

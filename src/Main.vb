@@ -2,7 +2,7 @@ Imports System.IO
 
 Public Class Main
 
-    Dim arrlistDiary As New ArrayList
+    Dim arrlistSkin As New ArrayList
     Dim IndexPointer
     Dim Counter
     Public dteDate As Date
@@ -48,19 +48,19 @@ Public Class Main
     Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         dteDate = Now
-        Dim strDiary As String
-        strDiary = "C:\Program Files\ReliTimer\Skins\skin.txt"
+        Dim strSkin As String
+        strSkin = "C:\Program Files\ReliTimer\Skins\skin.txt"
 
-        If File.Exists(strDiary) = True Then
-            arrlistDiary = LoadArray(strDiary)
+        If File.Exists(strSkin) = True Then
+            arrlistSkin = LoadArray(strSkin)
         Else
-            arrlistDiary.Add("")
+            arrlistSkin.Add("")
         End If
 
         ' The last line of the skin file is taken as the skin name; earlier lines are ignored.
         ' With no file, the appended empty string is the last entry, so the name is blank.
-        TextBox1.Text = CType(arrlistDiary(arrlistDiary.Count - 1), String)
-        IndexPointer = arrlistDiary.Count - 1
+        TextBox1.Text = CType(arrlistSkin(arrlistSkin.Count - 1), String)
+        IndexPointer = arrlistSkin.Count - 1
 
         ' Only "Skin2" gets the short time format; Timer1_Tick keeps to it.
         If TextBox1.Text = "Skin2" Then
@@ -98,19 +98,19 @@ Public Class Main
     ''' </summary>
     Private Sub LoadSkin(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Dim strDiary As String
-        strDiary = "C:\Program Files\ReliTimer\Skins\skin.txt"
+        Dim strSkin As String
+        strSkin = "C:\Program Files\ReliTimer\Skins\skin.txt"
 
-        If File.Exists(strDiary) = True Then
-            arrlistDiary = LoadArray(strDiary)
+        If File.Exists(strSkin) = True Then
+            arrlistSkin = LoadArray(strSkin)
         Else
             ' Each call without a file appends another empty entry. The list grows, but its last
             ' entry stays "".
-            arrlistDiary.Add("")
+            arrlistSkin.Add("")
         End If
 
-        TextBox1.Text = CType(arrlistDiary(arrlistDiary.Count - 1), String)
-        IndexPointer = arrlistDiary.Count - 1
+        TextBox1.Text = CType(arrlistSkin(arrlistSkin.Count - 1), String)
+        IndexPointer = arrlistSkin.Count - 1
 
     End Sub
 

@@ -1,7 +1,7 @@
 Imports System.IO
 
 Public Class Sound
-    Dim arrlistDiary As New ArrayList
+    Dim arrlistSkin As New ArrayList
     Dim IndexPointer
 
     Private Sub btnChange_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnChange.Click

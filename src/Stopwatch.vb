@@ -8,9 +8,9 @@ Public Class Stopwatch
     Dim Counter = 0
     Dim mCounter = 0
     Dim hCounter = 0
-    Dim arrlistDiary As New ArrayList
+    Dim arrlistSkin As New ArrayList
     ''' <summary>
-    ''' Holds the index of the last entry in arrlistDiary, set when the skin file is read.
+    ''' Holds the index of the last entry in arrlistSkin, set when the skin file is read.
     ''' </summary>
     Dim IndexPointer
 
@@ -23,19 +23,19 @@ Public Class Stopwatch
         If System.IO.File.Exists(path) = True Then
 
             ' load the data into the arraylist
-            arrlistDiary = LoadArray(path)
+            arrlistSkin = LoadArray(path)
 
         Else
 
             ' if the file does not exist then add a empty string to the arraylist
-            arrlistDiary.Add("")
+            arrlistSkin.Add("")
 
         End If
         ' show the last string added into the arraylist
-        TextBox1.Text = arrlistDiary(arrlistDiary.Count - 1)
+        TextBox1.Text = arrlistSkin(arrlistSkin.Count - 1)
 
         ' assign the last part of the arraylist into a variable for the pointer
-        IndexPointer = arrlistDiary.Count - 1
+        IndexPointer = arrlistSkin.Count - 1
 
     End Sub
 
@@ -72,7 +72,7 @@ Public Class Stopwatch
     End Sub
     Private Sub btnStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' This reads the skin file again. When the file is absent, each call appends one more
-        ' empty entry to arrlistDiary.
+        ' empty entry to arrlistSkin.
         Call LoadSkin(Me, e)
         Timer1.Interval = 1000
         Timer1.Start()
