@@ -59,13 +59,12 @@ Public Class Main
 
         ' The last line of the skin file is taken as the skin name; earlier lines are ignored.
         ' With no file, the appended empty string is the last entry, so the name is blank.
-        TextBox1.Text = CType(arrlistSkin(arrlistSkin.Count - 1), String)
+        TextBox1.Text = arrlistSkin(arrlistSkin.Count - 1)
         IndexPointer = arrlistSkin.Count - 1
 
         ' Only "Skin2" gets the short time format; Timer1_Tick keeps to it.
         If TextBox1.Text = "Skin2" Then
-            Dim DateAndTime As Date = Now
-            Label1.Text = DateAndTime.ToShortTimeString()
+            Label1.Text = dteDate.ToShortTimeString
         Else
             Label1.Text = dteDate.ToLongTimeString
         End If
@@ -109,7 +108,7 @@ Public Class Main
             arrlistSkin.Add("")
         End If
 
-        TextBox1.Text = CType(arrlistSkin(arrlistSkin.Count - 1), String)
+        TextBox1.Text = arrlistSkin(arrlistSkin.Count - 1)
         IndexPointer = arrlistSkin.Count - 1
 
     End Sub
