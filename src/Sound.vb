@@ -86,11 +86,11 @@ Public Class Sound
     End Sub
 
     Private Sub btnPlay_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPlay.MouseEnter
-        btnPlay.BackgroundImage = My.Resources.Resources.PlayHover
+        btnPlay.BackgroundImage = My.Resources.PlayHover
     End Sub
 
     Private Sub btnPlay_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPlay.MouseLeave
-        btnPlay.BackgroundImage = My.Resources.Resources.Play
+        btnPlay.BackgroundImage = My.Resources.Play
     End Sub
 
     Private Sub btnApply_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnApply.MouseEnter
@@ -121,19 +121,19 @@ Public Class Sound
     End Sub
 
     Private Sub imgMinimize_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgMinimize.MouseEnter
-        imgMinimize.Image = My.Resources.Resources.MinimizeHover
+        imgMinimize.Image = My.Resources.MinimizeHover
     End Sub
 
     Private Sub imgMinimize_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgMinimize.MouseLeave
-        imgMinimize.Image = My.Resources.Resources.Minimize1
+        imgMinimize.Image = My.Resources.Minimize1
     End Sub
 
     Private Sub imgClose_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgClose.MouseEnter
-        imgClose.Image = My.Resources.Resources.CloseHover
+        imgClose.Image = My.Resources.CloseHover
     End Sub
 
     Private Sub imgClose_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgClose.MouseLeave
-        imgClose.Image = My.Resources.Resources.Close
+        imgClose.Image = My.Resources.Close
     End Sub
 
 End Class
