@@ -33,17 +33,17 @@ Public Class Sound
 
     Public Function LoadArray(ByVal path As String)
         Dim SR As New StreamReader(path)
-        Dim Db As New ArrayList
+        Dim arrlist As New ArrayList
         Dim s As Object
         ' An empty file still yields one element, Nothing, because the read runs before the end
         ' check.
         Do
             s = SR.ReadLine
-            Db.Add(s)
+            arrlist.Add(s)
         Loop While SR.EndOfStream = False
         SR.Close()
 
-        Return Db
+        Return arrlist
     End Function
 
     Private Sub btnApply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnApply.Click

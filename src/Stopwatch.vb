@@ -46,7 +46,7 @@ Public Class Stopwatch
         ' variables used
         Dim oReader As New StreamReader(path)
         Dim line
-        Dim arrDummy As New ArrayList
+        Dim arrlist As New ArrayList
 
         ' The test comes after the first read, so even an empty file adds one entry and the list
         ' is never empty; Count - 1 in LoadSkin is therefore never -1.
@@ -54,14 +54,14 @@ Public Class Stopwatch
 
             ' loop until the end of the file
             line = oReader.ReadLine
-            arrDummy.Add(line)
+            arrlist.Add(line)
         Loop While Not (oReader.EndOfStream)
 
         ' close file stream
         oReader.Close()
 
         ' return the arraylist
-        Return arrDummy
+        Return arrlist
 
     End Function
     ''' <summary>
